@@ -32,7 +32,9 @@ Partial Module CodeAlg
     End Sub
 
     Sub Просмотреть() Handles Окно10КнопкаПредварительный0.Click
+        Dim Печать = Окно10Окно_печати10.PrintController
         Call New PrintPreviewDialog With {.Document = Окно10Окно_печати10}.ShowDialog()
+        Окно10Окно_печати10.PrintController = Печать
     End Sub
 
     Sub Напечатать() Handles Окно10КнопкаПечать0.Click
@@ -42,7 +44,7 @@ Partial Module CodeAlg
         End With
     End Sub
 
-    Sub НарисоватьЛист(sender As Object, e As PrintPageEventArgs) Handles Окно10Окно_печати10.PrintPage
+    Sub НарисоватьЛист(sender As Object, e As Printing.PrintPageEventArgs) Handles Окно10Окно_печати10.PrintPage
         e.Graphics.DrawString(Окно10НадписьПоздравляю0.Text, Окно10НадписьПоздравляю0.Font, Brushes.Black, e.MarginBounds)
     End Sub
 

@@ -5,7 +5,7 @@ Class runB : Inherits Button : End Class
 Class runP : Inherits Panel : End Class
 Class runDP : Inherits SplitContainer : End Class
 Class runPb : Inherits PictureBox : End Class
-Class runPrD : Inherits PrintDocument : End Class
+Class runPrD : Inherits Printing.PrintDocument : End Class
 
 Class PoleznieObj
     Public Имя As String

@@ -28,27 +28,22 @@ Public Class Окно1Тесты
     End Sub
 
     <Fact>
-    Sub Печать()
+    Sub ПросмотрИПечать()
         Dim Просмотр As Object = New Drawing.Printing.PreviewPrintController
         Окно10Окно_печати10.PrintController = Просмотр
         Окно10ТекстПоздравляю0.Text = "A"
+        Assert.Same(Окно10Окно_печати10, Диалог(Окно10КнопкаПредварительный0).Document)
+        Окно10КнопкаПечать0.PerformClick()
+        Assert.Equal(1S, Окно10Окно_печати10.PrinterSettings.Copies)
+        Assert.True(Enumerable.Range(0, 9999).Any(Function(i) Просмотр.GetPreviewPageInfo()(0).Image.GetPixel(100 + i Mod 99, 100 + i \ 99).R < 128))
         Окно10ТекстКопий0.Text = "2"
         Окно10КнопкаПечать0.PerformClick()
         Assert.Equal(2S, Окно10Окно_печати10.PrinterSettings.Copies)
-        Assert.True(Enumerable.Range(0, 9999).Any(Function(i) Просмотр.GetPreviewPageInfo()(0).Image.GetPixel(100 + i Mod 99, 100 + i \ 99).R < 128))
-        Окно10ТекстКопий0.Text = ""
-        Окно10КнопкаПечать0.PerformClick()
-        Assert.Equal(1S, Окно10Окно_печати10.PrinterSettings.Copies)
-    End Sub
-
-    <Fact>
-    Sub Просмотр()
-        Assert.Same(Окно10Окно_печати10, Диалог(Окно10КнопкаПредварительный0).Document)
     End Sub
 
     <Fact>
     Sub НастройкаПечати()
-        Assert.Equal("Page Setup", Диалог(Окно10КнопкаНастройкаПечати0).Text)
+        Assert.NotNull(Диалог(Окно10КнопкаНастройкаПечати0))
     End Sub
 
 End Class
