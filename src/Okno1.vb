@@ -44,7 +44,7 @@ Partial Module CodeAlg
         End With
     End Sub
 
-    Sub НарисоватьЛист(sender As Object, e As Printing.PrintPageEventArgs) Handles Окно10Окно_печати10.PrintPage
+    Sub НарисоватьЛист(sender As Object, e As PrintPageEventArgs) Handles Окно10Окно_печати10.PrintPage
         e.Graphics.DrawString(Окно10НадписьПоздравляю0.Text, Окно10НадписьПоздравляю0.Font, Brushes.Black, e.MarginBounds)
     End Sub
 

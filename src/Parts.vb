@@ -1,11 +1,34 @@
-Class runF : Inherits Form : End Class
-Class runLb : Inherits Label : End Class
-Class runT : Inherits TextBox : End Class
-Class runB : Inherits Button : End Class
-Class runP : Inherits Panel : End Class
-Class runDP : Inherits SplitContainer : End Class
-Class runPb : Inherits PictureBox : End Class
-Class runPrD : Inherits Printing.PrintDocument : End Class
+Class runF
+    Inherits Form
+End Class
+
+Class runLb
+    Inherits Label
+End Class
+
+Class runT
+    Inherits TextBox
+End Class
+
+Class runB
+    Inherits Button
+End Class
+
+Class runP
+    Inherits Panel
+End Class
+
+Class runDP
+    Inherits SplitContainer
+End Class
+
+Class runPb
+    Inherits PictureBox
+End Class
+
+Class runPrD
+    Inherits PrintDocument
+End Class
 
 Class PoleznieObj
     Public Имя As String
