@@ -12,26 +12,26 @@ Partial Module CodeAlg
     ''' its handlers. Assigning a new object to a field moves the handlers from the old object to
     ''' the new one.
     ''' </summary>
-    Public WithEvents Окно10Окно10 As runF = New runF
-    Public WithEvents Окно10Надпись10 As runLb = New runLb
-    Public WithEvents Окно10Надпись20 As runLb = New runLb
-    Public WithEvents Окно10ПанельОткрытка0 As runP = New runP
-    Public WithEvents Окно10ТекстЖеланий0 As runT = New runT
-    Public WithEvents Окно10Двойная_панель10 As runDP = New runDP
-    Public WithEvents Окно10Окно_печати10 As runPrD = New runPrD
-    Public WithEvents Окно10Надпись30 As runLb = New runLb
-    Public WithEvents Окно10ТекстКопий0 As runT = New runT
-    Public WithEvents Окно10КнопкаНастройкаПечати0 As runB = New runB
-    Public WithEvents Окно10КнопкаПредварительный0 As runB = New runB
-    Public WithEvents Окно10КнопкаПечать0 As runB = New runB
-    Public WithEvents Окно10ТекстПоздравляю0 As runT = New runT
-    Public WithEvents Окно10РисунокОткрытки0 As runPb = New runPb
-    Public WithEvents Окно10НадписьПоздравляю0 As runLb = New runLb
+    Public WithEvents Окно10Окно10 As Form = New Form
+    Public WithEvents Окно10Надпись10 As Label = New Label
+    Public WithEvents Окно10Надпись20 As Label = New Label
+    Public WithEvents Окно10ПанельОткрытка0 As Panel = New Panel
+    Public WithEvents Окно10ТекстЖеланий0 As TextBox = New TextBox
+    Public WithEvents Окно10Двойная_панель10 As SplitContainer = New SplitContainer
+    Public WithEvents Окно10Окно_печати10 As PrintDocument = New PrintDocument
+    Public WithEvents Окно10Надпись30 As Label = New Label
+    Public WithEvents Окно10ТекстКопий0 As TextBox = New TextBox
+    Public WithEvents Окно10КнопкаНастройкаПечати0 As Button = New Button
+    Public WithEvents Окно10КнопкаПредварительный0 As Button = New Button
+    Public WithEvents Окно10КнопкаПечать0 As Button = New Button
+    Public WithEvents Окно10ТекстПоздравляю0 As TextBox = New TextBox
+    Public WithEvents Окно10РисунокОткрытки0 As PictureBox = New PictureBox
+    Public WithEvents Окно10НадписьПоздравляю0 As Label = New Label
 
     ''' <summary>
     ''' The helper objects have a form instance of their own, kept apart from Окно10Окно10.
     ''' </summary>
-    Public WithEvents _Полезные_объекты0_Полезные_объекты0 As runF = New runF
+    Public WithEvents _Полезные_объекты0_Полезные_объекты0 As Form = New Form
     ''' <summary>
     ''' Each name argument is the field's middle part with spaces for underscores, as in "_Экран"
     ''' for _Полезные_объекты0_Экран0.
