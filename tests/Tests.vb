@@ -1,7 +1,7 @@
 Public Class Окно1Тесты
 
     Sub New()
-        Окно10Окно10.Show()
+        Окно1.Show()
     End Sub
 
     Function Диалог(Кнопка As Button) As Object
@@ -17,33 +17,33 @@ Public Class Окно1Тесты
 
     <Fact>
     Sub Раскладка()
-        Assert.True(Окно10ПанельОткрытка0.Parent Is Окно10Двойная_панель10.Panel1 And Окно10Надпись10.Bottom <= Окно10ТекстПоздравляю0.Top)
+        Assert.True(ПанельОткрытка.Parent Is Двойная_панель1.Panel1 And Надпись1.Bottom <= ТекстПоздравляю.Top)
     End Sub
 
     <Fact>
     Sub Открытка()
-        Окно10ТекстПоздравляю0.Text = "A"
-        Окно10ТекстЖеланий0.Text = "B"
-        Assert.Equal("A" & vbLf & "B", Окно10НадписьПоздравляю0.Text)
+        ТекстПоздравляю.Text = "A"
+        ТекстЖеланий.Text = "B"
+        Assert.Equal("A" & vbLf & "B", НадписьПоздравляю.Text)
     End Sub
 
     <Fact>
     Sub ПросмотрИПечать()
         Dim Просмотр As Object = New Drawing.Printing.PreviewPrintController
-        Окно10Окно_печати10.PrintController = Просмотр
-        Окно10ТекстПоздравляю0.Text = "A"
-        Assert.Same(Окно10Окно_печати10, Диалог(Окно10КнопкаПредварительный0).Document)
-        Окно10КнопкаПечать0.PerformClick()
-        Assert.Equal(1S, Окно10Окно_печати10.PrinterSettings.Copies)
+        Окно_печати1.PrintController = Просмотр
+        ТекстПоздравляю.Text = "A"
+        Assert.Same(Окно_печати1, Диалог(КнопкаПредварительный).Document)
+        КнопкаПечать.PerformClick()
+        Assert.Equal(1S, Окно_печати1.PrinterSettings.Copies)
         Assert.True(Enumerable.Range(0, 9999).Any(Function(i) Просмотр.GetPreviewPageInfo()(0).Image.GetPixel(100 + i Mod 99, 100 + i \ 99).R < 128))
-        Окно10ТекстКопий0.Text = "2"
-        Окно10КнопкаПечать0.PerformClick()
-        Assert.Equal(2S, Окно10Окно_печати10.PrinterSettings.Copies)
+        ТекстКопий.Text = "2"
+        КнопкаПечать.PerformClick()
+        Assert.Equal(2S, Окно_печати1.PrinterSettings.Copies)
     End Sub
 
     <Fact>
     Sub НастройкаПечати()
-        Assert.NotNull(Диалог(Окно10КнопкаНастройкаПечати0))
+        Assert.NotNull(Диалог(КнопкаНастройкаПечати))
     End Sub
 
 End Class
