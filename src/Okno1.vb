@@ -16,7 +16,7 @@ Partial Module CodeAlg
             .Panel2.Controls.AddRange({КнопкаПечать, КнопкаПредварительный, КнопкаНастройкаПечати,
                 ТекстКопий, Надпись3, ТекстЖеланий, Надпись2, ТекстПоздравляю, Надпись1})
             Dim Подписи = {"Печать", "Предварительный просмотр", "Настройка печати", "", "Копий:", "", "Желаю:", "", "Поздравляю:"}
-            For i = 0 To 8
+            For i = 0 To UBound(Подписи)
                 .Panel2.Controls(i).Dock = DockStyle.Top
                 .Panel2.Controls(i).Text = Подписи(i)
             Next
@@ -32,9 +32,9 @@ Partial Module CodeAlg
     End Sub
 
     Sub Просмотреть() Handles КнопкаПредварительный.Click
-        Dim Печать = Окно_печати1.PrintController
+        Dim Контроллер = Окно_печати1.PrintController
         Call New PrintPreviewDialog With {.Document = Окно_печати1}.ShowDialog()
-        Окно_печати1.PrintController = Печать
+        Окно_печати1.PrintController = Контроллер
     End Sub
 
     Sub Напечатать() Handles КнопкаПечать.Click
